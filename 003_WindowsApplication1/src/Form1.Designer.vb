@@ -41,6 +41,7 @@ Partial Class Form1
         '
         'KundenAufträgeBindingSource
         '
+        'DataSource before DataMember: Mono drops a DataMember that the data source doesn't hold yet.
         Me.KundenAufträgeBindingSource.DataSource = Me.KundenBindingSource
         Me.KundenAufträgeBindingSource.DataMember = "KundenAufträge"
         '
@@ -54,6 +55,7 @@ Partial Class Form1
         '
         'AuftragsdatenDataGridView
         '
+        'Fixed columns: while no customer is selected, Mono's BindingSource holds a list without the order columns.
         Me.AuftragsdatenDataGridView.AutoGenerateColumns = False
         Me.AuftragsdatenDataGridView.Columns.AddRange(New System.Windows.Forms.DataGridViewColumn() {Me.AuftragsNrColumn, Me.KundenNrColumn, Me.NameColumn, Me.AnzahlColumn, Me.ProduktColumn})
         Me.AuftragsdatenDataGridView.DataSource = Me.KundenAufträgeBindingSource
